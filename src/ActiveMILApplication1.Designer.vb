@@ -97,6 +97,7 @@ Partial Class ActiveMILApplication1
         'AxMDigitizer1
         '
         Me.AxMDigitizer1.Enabled = True
+        Me.AxMDigitizer1.Image = Me.AxMImage1
         Me.AxMDigitizer1.Location = New System.Drawing.Point(104, 8)
         Me.AxMDigitizer1.Name = "AxMDigitizer1"
         Me.AxMDigitizer1.OcxState = CType(resources.GetObject("AxMDigitizer1.OcxState"), System.Windows.Forms.AxHost.State)
@@ -106,6 +107,7 @@ Partial Class ActiveMILApplication1
         'AxMDisplay1
         '
         Me.AxMDisplay1.Enabled = True
+        Me.AxMDisplay1.Image = Me.AxMImage1
         Me.AxMDisplay1.Location = New System.Drawing.Point(8, 48)
         Me.AxMDisplay1.Name = "AxMDisplay1"
         Me.AxMDisplay1.OcxState = CType(resources.GetObject("AxMDisplay1.OcxState"), System.Windows.Forms.AxHost.State)
@@ -115,6 +117,7 @@ Partial Class ActiveMILApplication1
         'AxMDisplay2
         '
         Me.AxMDisplay2.Enabled = True
+        Me.AxMDisplay2.Image = Me.AxMImage2
         Me.AxMDisplay2.Location = New System.Drawing.Point(248, 48)
         Me.AxMDisplay2.Name = "AxMDisplay2"
         Me.AxMDisplay2.OcxState = CType(resources.GetObject("AxMDisplay2.OcxState"), System.Windows.Forms.AxHost.State)
@@ -124,6 +127,7 @@ Partial Class ActiveMILApplication1
         'AxMDisplay3
         '
         Me.AxMDisplay3.Enabled = True
+        Me.AxMDisplay3.Image = Me.AxMImage3
         Me.AxMDisplay3.Location = New System.Drawing.Point(8, 240)
         Me.AxMDisplay3.Name = "AxMDisplay3"
         Me.AxMDisplay3.OcxState = CType(resources.GetObject("AxMDisplay3.OcxState"), System.Windows.Forms.AxHost.State)
@@ -133,6 +137,7 @@ Partial Class ActiveMILApplication1
         'AxMDisplay4
         '
         Me.AxMDisplay4.Enabled = True
+        Me.AxMDisplay4.Image = Me.AxMImage4
         Me.AxMDisplay4.Location = New System.Drawing.Point(248, 240)
         Me.AxMDisplay4.Name = "AxMDisplay4"
         Me.AxMDisplay4.OcxState = CType(resources.GetObject("AxMDisplay4.OcxState"), System.Windows.Forms.AxHost.State)
@@ -167,6 +172,7 @@ Partial Class ActiveMILApplication1
         'AxMDigitizer2
         '
         Me.AxMDigitizer2.Enabled = True
+        Me.AxMDigitizer2.Image = Me.AxMImage2
         Me.AxMDigitizer2.Location = New System.Drawing.Point(208, 8)
         Me.AxMDigitizer2.Name = "AxMDigitizer2"
         Me.AxMDigitizer2.OcxState = CType(resources.GetObject("AxMDigitizer2.OcxState"), System.Windows.Forms.AxHost.State)
@@ -176,6 +182,7 @@ Partial Class ActiveMILApplication1
         'AxMDigitizer3
         '
         Me.AxMDigitizer3.Enabled = True
+        Me.AxMDigitizer3.Image = Me.AxMImage3
         Me.AxMDigitizer3.Location = New System.Drawing.Point(328, 8)
         Me.AxMDigitizer3.Name = "AxMDigitizer3"
         Me.AxMDigitizer3.OcxState = CType(resources.GetObject("AxMDigitizer3.OcxState"), System.Windows.Forms.AxHost.State)
@@ -185,6 +192,7 @@ Partial Class ActiveMILApplication1
         'AxMDigitizer4
         '
         Me.AxMDigitizer4.Enabled = True
+        Me.AxMDigitizer4.Image = Me.AxMImage4
         Me.AxMDigitizer4.Location = New System.Drawing.Point(424, 8)
         Me.AxMDigitizer4.Name = "AxMDigitizer4"
         Me.AxMDigitizer4.OcxState = CType(resources.GetObject("AxMDigitizer4.OcxState"), System.Windows.Forms.AxHost.State)
