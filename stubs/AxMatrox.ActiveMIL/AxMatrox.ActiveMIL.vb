@@ -34,7 +34,7 @@ Public Class AxMImage
     Inherits AxMControl
 
     Friend ReadOnly Frame As New Bitmap(320, 240)
-    Friend Event FrameGrabbed As System.EventHandler
+    Friend Event FrameGrabbed As EventHandler
 
     Friend Sub OnFrameGrabbed()
         RaiseEvent FrameGrabbed(Me, EventArgs.Empty)
