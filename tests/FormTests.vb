@@ -1,6 +1,3 @@
-Imports System.Windows.Forms
-Imports Xunit
-
 Public Class FormTests
 
     Private Shared ReadOnly DisplayNames() As String = {"AxMDisplay1", "AxMDisplay2", "AxMDisplay3", "AxMDisplay4"}
